@@ -1,0 +1,13 @@
+Public Class frmMain
+
+    Private Sub AppointmentScoresToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAppointmentSummary.Click
+        ' Opens the default instance of frmAppointments before this menu closes itself.
+        frmAppointments.Show()
+
+        Me.Close()
+    End Sub
+
+    Private Sub mnuExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuExit.Click
+        Me.Close()
+    End Sub
+End Class
