@@ -1256,3 +1256,34 @@ Public Class DecisionsDataSet
         End Property
     End Class
 End Class
+
+Namespace DecisionsDataSetTableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class tblDecisionsTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private _clearBeforeFill As Boolean
+        
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        Public Overloads Overridable Function Fill(ByVal dataTable As DecisionsDataSet.tblDecisionsDataTable) As Integer
+            Dim adapter As New Global.System.Data.OleDb.OleDbDataAdapter("SELECT * FROM tblDecisions", New Global.System.Data.OleDb.OleDbConnection(Global.Decision.My.MySettings.Default.DecisionsConnectionString1))
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Return adapter.Fill(dataTable)
+        End Function
+    End Class
+End Namespace
