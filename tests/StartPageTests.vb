@@ -36,7 +36,9 @@ Public Class StartPageTests
                 stillOpen = OpenForms(Of Form)().Count
                 OpenForms(Of frmMain)().Single().mnuExit.PerformClick()
             End Sub,
-            Sub() stillOpen = -2)
+            Sub()
+                'Not run once Exit has ended the program.
+            End Sub)
 
         Assert.Equal(1, aboutBoxes)
         Assert.Equal(1, stillOpen)
