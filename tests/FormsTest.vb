@@ -38,7 +38,7 @@ Public MustInherit Class FormsTest
         Using timer As New Timer With {.Interval = 50}
             AddHandler timer.Tick,
                 Sub()
-                    For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
+                    For Each box As Form In OpenForms(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
                         Dim text As Object = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)
                         boxes.Add(box.Text & ": " & CStr(text))
                         box.Close()
@@ -63,9 +63,7 @@ Public MustInherit Class FormsTest
                         done += 1
                         steps(done - 1)()
                     Else
-                        For Each open As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                            open.Close()
-                        Next
+                        CloseOpenForms()
                     End If
                 End Sub
             timer.Start()
@@ -74,10 +72,14 @@ Public MustInherit Class FormsTest
         Return done
     End Function
 
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each open As Form In Application.OpenForms.Cast(Of Form)().ToList()
+    Private Shared Sub CloseOpenForms()
+        For Each open As Form In OpenForms(Of Form)()
             open.Close()
         Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        CloseOpenForms()
         IO.Directory.Delete(DataDirectory, True)
     End Sub
 End Class
