@@ -49,6 +49,9 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         ' SQLite binds ? markers by position, as OLE DB does, whatever the parameters' names.
+        ' Each run takes a copy of this command, disposed after it: Mono.Data.Sqlite keeps a
+        ' command's prepared statements until the command is disposed, and while any are kept
+        ' closing the connection leaves the database file open.
         Public ReadOnly Property Parameters As SqliteParameterCollection
             Get
                 Return Sqlite.Parameters
@@ -56,11 +59,16 @@ Namespace Global.System.Data.OleDb
         End Property
 
         Public Function ExecuteNonQuery() As Integer
-            Return Sqlite.ExecuteNonQuery()
+            Using run As SqliteCommand = Sqlite.Clone()
+                Return run.ExecuteNonQuery()
+            End Using
         End Function
 
+        ' The copy is disposed when the reader closes.
         Public Function ExecuteReader() As OleDbDataReader
-            Return New OleDbDataReader(Sqlite.ExecuteReader())
+            Using run As SqliteCommand = Sqlite.Clone()
+                Return New OleDbDataReader(run.ExecuteReader())
+            End Using
         End Function
     End Class
 
@@ -92,7 +100,7 @@ Namespace Global.System.Data.OleDb
         Public Function Fill(ByVal dataTable As DataTable) As Integer
             SelectCommand.Connection.Open()
             Try
-                Using adapter As New SqliteDataAdapter(SelectCommand.Sqlite)
+                Using run As SqliteCommand = SelectCommand.Sqlite.Clone(), adapter As New SqliteDataAdapter(run)
                     Return adapter.Fill(dataTable)
                 End Using
             Finally
