@@ -83,6 +83,10 @@ Namespace Global.System.Data.OleDb
             Return Reader.Read()
         End Function
 
+        Public Sub Close()
+            Reader.Close()
+        End Sub
+
         Default Public ReadOnly Property Item(ByVal ordinal As Integer) As Object
             Get
                 Return Reader(ordinal)

@@ -68,7 +68,7 @@ Public Class AppointmentFormTests
     End Sub
 
     <Fact>
-    Public Sub SubmitOnADateAlreadySavedShowsTheDatabaseErrorAndKeepsWhatWasEntered()
+    Public Sub SubmitOnADateAlreadySavedShowsTheDatabaseErrorClosesTheDatabaseAndKeepsWhatWasEntered()
         Dim form As frmAppointments = ShowAppointmentForm()
         Enter(form, 3, "First.")
         MessageBoxesOf(AddressOf form.btnSubmit.PerformClick)
@@ -79,6 +79,7 @@ Public Class AppointmentFormTests
 
         Assert.StartsWith("Oledb Error: ", Assert.Single(boxes))
         Assert.Contains("tblDecisions.fldDate", boxes(0))
+        Assert.Equal(0, HandlesOnTheDatabase())
         Assert.Equal(appointment, Entered(form))
         Assert.Equal("First.", Assert.Single(SavedRows()).Last())
     End Sub
@@ -108,7 +109,7 @@ Public Class AppointmentFormTests
     End Sub
 
     <Fact>
-    Public Sub DisplayListsEveryAppointmentInTheDisplayWindow()
+    Public Sub DisplayListsEveryAppointmentInTheDisplayWindowAndClosesTheDatabase()
         Dim form As frmAppointments = ShowAppointmentForm()
         Enter(form, 5, "Calm.", form.chkOnTime, form.chkEncouragement, form.chkInvolvement)
         Dim first As String() = Entered(form)
@@ -121,6 +122,7 @@ Public Class AppointmentFormTests
 
         Assert.Empty(boxes)
         Assert.True(form.IsDisposed)
+        Assert.Equal(0, HandlesOnTheDatabase())
         Dim display As frmDisplayAppointments = OpenForms(Of frmDisplayAppointments)().Single()
         Assert.Equal(2, display.DecisionsDataSet.tblDecisions.Rows.Count)
         Dim listed As List(Of String()) = display.ListViewDisplayAppointments.Items.Cast(Of ListViewItem)().

@@ -30,6 +30,12 @@ Public MustInherit Class FormsTest
         Return Application.OpenForms.OfType(Of T)().ToList()
     End Function
 
+    ''' <summary>How many handles this process holds open on the test's Decisions.mdb.</summary>
+    Protected Function HandlesOnTheDatabase() As Integer
+        Dim database As String = IO.Path.Combine(DataDirectory, "Decisions.mdb")
+        Return IO.Directory.GetFiles("/proc/self/fd").Count(Function(fd) Mono.Unix.UnixPath.TryReadLink(fd) = database)
+    End Function
+
     ''' <summary>
     ''' Runs the action; each message box that it shows is read, as "caption: text", and closed.
     ''' </summary>

@@ -48,6 +48,7 @@ Public Class frmAppointments
 
         Catch Excep As Exception
             MsgBox(Excep.Message, MsgBoxStyle.Critical, "Oledb Error")
+            DatabaseConnection.Close()
         End Try
 
     End Sub

@@ -83,6 +83,7 @@ Public Class frmAppointments
             ' Any failure while binding or executing is shown to the user here instead of
             ' propagating out of the click handler.
             MsgBox(Ex.Message, MsgBoxStyle.Critical, "Oledb Error")
+            myConnection.Close()
         End Try
 
 
@@ -135,6 +136,8 @@ Public Class frmAppointments
                 Me.Close()
             End If
         End While
+        myDataReader.Close()
+        myConnection.Close()
 
 
     End Sub

@@ -24,6 +24,7 @@ Module modDatabase
             lvwAppointments.Items.Add(appointment)
         End While
 
+        myDataReader.Close()
         myConnection.Close()
     End Sub
 End Module
