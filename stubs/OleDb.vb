@@ -49,15 +49,15 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         ' SQLite binds ? markers by position, as OLE DB does, whatever the parameters' names.
-        ' Each run takes a copy of this command, disposed after it: Mono.Data.Sqlite keeps a
-        ' command's prepared statements until the command is disposed, and while any are kept
-        ' closing the connection leaves the database file open.
         Public ReadOnly Property Parameters As SqliteParameterCollection
             Get
                 Return Sqlite.Parameters
             End Get
         End Property
 
+        ' Each run takes a copy of this command, disposed after it: Mono.Data.Sqlite keeps a
+        ' command's prepared statements until the command is disposed, and while any are kept
+        ' closing the connection leaves the database file open.
         Public Function ExecuteNonQuery() As Integer
             Using run As SqliteCommand = Sqlite.Clone()
                 Return run.ExecuteNonQuery()
