@@ -1,7 +1,7 @@
 Public Class frmMain
 
-    Private Sub AppointmentScoresToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAppointmentSummary.Click
-        ' Opens the default instance of frmAppointments before this menu closes itself.
+    Private Sub mnuAppointmentSummary_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAppointmentSummary.Click
+        ' Opens the default instance of frmAppointments before the start page closes itself.
         frmAppointments.Show()
 
         Me.Close()
